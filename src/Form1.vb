@@ -22,54 +22,57 @@ Public Class Form1
         intDoTotalCh = Convert.ToInt16(txtTotalDoChannel.Text)
         'open com port
         hPort = UART.Open("COM" & cmbComPort.Text & "," & txtBaudRate.Text)
-        'read DIO value
-        DIValue = 0
-        DOValue = 0
-        ' DIValue and DOValue are zeroed first, and the text boxes below are filled even when this
-        ' read fails.
-        If ReadDIO(hPort, PAC_REMOTE_IO(Convert.ToInt32(txtAddress.Text)), intDiTotalCh, intDoTotalCh, DIValue, DOValue) = False Then
-            Dim uiErrCode As UInt32
-            uiErrCode = ErrHandling.GetLastError()
+        Try
+            'read DIO value
+            DIValue = 0
+            DOValue = 0
+            ' DIValue and DOValue are zeroed first, and the text boxes below are filled even when this
+            ' read fails.
+            If ReadDIO(hPort, PAC_REMOTE_IO(Convert.ToInt32(txtAddress.Text)), intDiTotalCh, intDoTotalCh, DIValue, DOValue) = False Then
+                Dim uiErrCode As UInt32
+                uiErrCode = ErrHandling.GetLastError()
 
-            ' The message is the ErrCode name followed directly by the hex code, e.g. code 26 ends
-            ' in "Error Code: 0x1A".
-            MessageBox.Show(CType(uiErrCode, ErrCode).ToString() & "Error Code: 0x" & uiErrCode.ToString("X"))
-        End If
-
-
-        txtReadDIValue.Text = DIValue.ToString("X")
-        txtReadDoValue.Text = DOValue.ToString("X")
-
-        'read Low DIO/DO latch value  and Get Low Latch Value
-        DILowLatchValue = 0
-        DOLowLatchValue = 0
-        'read DIO latch
-        If ReadDIOLatch(hPort, PAC_REMOTE_IO(Convert.ToInt32(txtAddress.Text)), intDiTotalCh, intDoTotalCh, 0, DILowLatchValue, DOLowLatchValue) = False Then
-            Dim uiErrCode As UInt32
-            uiErrCode = ErrHandling.GetLastError()
-            MessageBox.Show(CType(uiErrCode, ErrCode).ToString() & "Error Code: 0x" & uiErrCode.ToString("X"))
-        End If
+                ' The message is the ErrCode name followed directly by the hex code, e.g. code 26 ends
+                ' in "Error Code: 0x1A".
+                MessageBox.Show(CType(uiErrCode, ErrCode).ToString() & "Error Code: 0x" & uiErrCode.ToString("X"))
+            End If
 
 
-        txtDiLowValue.Text = DILowLatchValue.ToString("X")
-        txtDoLowValue.Text = DOLowLatchValue.ToString("X")
+            txtReadDIValue.Text = DIValue.ToString("X")
+            txtReadDoValue.Text = DOValue.ToString("X")
+
+            'read Low DIO/DO latch value  and Get Low Latch Value
+            DILowLatchValue = 0
+            DOLowLatchValue = 0
+            'read DIO latch
+            If ReadDIOLatch(hPort, PAC_REMOTE_IO(Convert.ToInt32(txtAddress.Text)), intDiTotalCh, intDoTotalCh, 0, DILowLatchValue, DOLowLatchValue) = False Then
+                Dim uiErrCode As UInt32
+                uiErrCode = ErrHandling.GetLastError()
+                MessageBox.Show(CType(uiErrCode, ErrCode).ToString() & "Error Code: 0x" & uiErrCode.ToString("X"))
+            End If
 
 
-        'read High DIO/DO latch value  and Get High Latch Value
-        DIHighLatchValue = 0
-        DOHighLatchValue = 0
-        'read DIO latch
-        If ReadDIOLatch(hPort, PAC_REMOTE_IO(Convert.ToInt32(txtAddress.Text)), intDiTotalCh, intDoTotalCh, 1, DIHighLatchValue, DOHighLatchValue) = False Then
-            Dim uiErrCode As UInt32
-            uiErrCode = ErrHandling.GetLastError()
-            MessageBox.Show(CType(uiErrCode, ErrCode).ToString() & "Error Code: 0x" & uiErrCode.ToString("X"))
-        End If
+            txtDiLowValue.Text = DILowLatchValue.ToString("X")
+            txtDoLowValue.Text = DOLowLatchValue.ToString("X")
 
-        txtDiHighValue.Text = DIHighLatchValue.ToString("X")
-        txtDoHighValue.Text = DOHighLatchValue.ToString("X")
 
-        'close com port
-        UART.Close(hPort)
+            'read High DIO/DO latch value  and Get High Latch Value
+            DIHighLatchValue = 0
+            DOHighLatchValue = 0
+            'read DIO latch
+            If ReadDIOLatch(hPort, PAC_REMOTE_IO(Convert.ToInt32(txtAddress.Text)), intDiTotalCh, intDoTotalCh, 1, DIHighLatchValue, DOHighLatchValue) = False Then
+                Dim uiErrCode As UInt32
+                uiErrCode = ErrHandling.GetLastError()
+                MessageBox.Show(CType(uiErrCode, ErrCode).ToString() & "Error Code: 0x" & uiErrCode.ToString("X"))
+            End If
+
+            txtDiHighValue.Text = DIHighLatchValue.ToString("X")
+            txtDoHighValue.Text = DOHighLatchValue.ToString("X")
+
+        Finally
+            'close com port
+            UART.Close(hPort)
+        End Try
 
     End Sub
 
@@ -78,18 +81,21 @@ Public Class Form1
         'open com port
         hPort = UART.Open("COM" & cmbComPort.Text & "," & txtBaudRate.Text)
 
-        If ClearDIOLatch(hPort, PAC_REMOTE_IO(Convert.ToInt32(txtAddress.Text))) = False Then
-            Dim uiErrCode As UInt32
-            uiErrCode = ErrHandling.GetLastError()
-            MessageBox.Show(CType(uiErrCode, ErrCode).ToString() & "Error Code: 0x" & uiErrCode.ToString("X"))
-        End If
-        ' The latch boxes are reset to "0" even when the clear fails.
-        txtDiLowValue.Text = "0"
-        txtDiHighValue.Text = "0"
-        txtDoHighValue.Text = "0"
-        txtDoLowValue.Text = "0"
-        'close com port
-        UART.Close(hPort)
+        Try
+            If ClearDIOLatch(hPort, PAC_REMOTE_IO(Convert.ToInt32(txtAddress.Text))) = False Then
+                Dim uiErrCode As UInt32
+                uiErrCode = ErrHandling.GetLastError()
+                MessageBox.Show(CType(uiErrCode, ErrCode).ToString() & "Error Code: 0x" & uiErrCode.ToString("X"))
+            End If
+            ' The latch boxes are reset to "0" even when the clear fails.
+            txtDiLowValue.Text = "0"
+            txtDiHighValue.Text = "0"
+            txtDoHighValue.Text = "0"
+            txtDoLowValue.Text = "0"
+        Finally
+            'close com port
+            UART.Close(hPort)
+        End Try
     End Sub
 
     Private Sub btnWriteDo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWriteDo.Click
@@ -97,15 +103,18 @@ Public Class Form1
 
         'open com port
         hPort = UART.Open("COM" & cmbComPort.Text & "," & txtBaudRate.Text)
-        ' The write value is parsed as hex, so "FF" writes 255; the channel count comes straight
-        ' from the text box, not intDoTotalCh.
-        If WriteDO(hPort, PAC_REMOTE_IO(Convert.ToInt32(txtAddress.Text)), Convert.ToInt32(txtTotalDoChannel.Text), Convert.ToUInt32(txtDOWriteValue.Text, 16)) = False Then
-            Dim uiErrCode As UInt32
-            uiErrCode = ErrHandling.GetLastError()
-            MessageBox.Show(CType(uiErrCode, ErrCode).ToString() & "Error Code: 0x" & uiErrCode.ToString("X"))
-        End If
+        Try
+            ' The write value is parsed as hex, so "FF" writes 255; the channel count comes straight
+            ' from the text box, not intDoTotalCh.
+            If WriteDO(hPort, PAC_REMOTE_IO(Convert.ToInt32(txtAddress.Text)), Convert.ToInt32(txtTotalDoChannel.Text), Convert.ToUInt32(txtDOWriteValue.Text, 16)) = False Then
+                Dim uiErrCode As UInt32
+                uiErrCode = ErrHandling.GetLastError()
+                MessageBox.Show(CType(uiErrCode, ErrCode).ToString() & "Error Code: 0x" & uiErrCode.ToString("X"))
+            End If
 
-        'close com port
-        UART.Close(hPort)
+        Finally
+            'close com port
+            UART.Close(hPort)
+        End Try
     End Sub
 End Class

@@ -32,6 +32,17 @@ Public Class Form1Tests
         Return {Box("txtDiHighValue").Text, Box("txtDoHighValue").Text, Box("txtDiLowValue").Text, Box("txtDoLowValue").Text}
     End Function
 
+    ''' <summary>Clicks a button while one of its boxes holds no number; the job fails but lets its port go.</summary>
+    Private Sub AssertANonNumberLetsThePortGo(ByVal button As String, ByVal boxName As String, ByVal port As String)
+        Dim entry As String = Box(boxName).Text
+        Box(boxName).Text = "x"
+        Assert.Throws(Of FormatException)(Sub() Click(button))
+        Box(boxName).Text = entry
+        Dim hPort As IntPtr = UART.Open("COM" & port & ",9600")
+        Assert.NotEqual(IntPtr.Zero, hPort)
+        UART.Close(hPort)
+    End Sub
+
     ''' <summary>Clicks a button, closes each message box that it shows and returns their texts.</summary>
     Private Function ClickAndCloseMessages(ByVal name As String) As List(Of String)
         Dim messages As New List(Of String)
@@ -54,6 +65,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub ReadShowsDioAndBothLatches()
         Box("cmbComPort").Text = "1"
+        AssertANonNumberLetsThePortGo("btnOn", "txtAddress", "1")
         WriteDo("A5")
         WriteDo("0F")
         Click("btnOn")
@@ -64,6 +76,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub ClearResetsBothLatches()
         Box("cmbComPort").Text = "2"
+        AssertANonNumberLetsThePortGo("btnOff", "txtAddress", "2")
         WriteDo("A5")
         WriteDo("0F")
         Click("btnOff")
@@ -76,6 +89,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub WriteDoSetsTheOutputsFromHex()
         Box("cmbComPort").Text = "3"
+        AssertANonNumberLetsThePortGo("btnWriteDo", "txtDOWriteValue", "3")
         WriteDo("FF")
         Dim hPort As IntPtr = UART.Open("COM3,9600")
         Dim diValue, doValue As UInt32

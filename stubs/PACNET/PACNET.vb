@@ -8,6 +8,7 @@ Public Enum ErrCode As UInteger
     PAC_ERR_INVALID_BAUDRATE
     PAC_ERR_PORT_NOT_OPEN
     PAC_ERR_TIMEOUT
+    PAC_ERR_PORT_IN_USE
 End Enum
 
 Public Class ErrHandling
@@ -32,7 +33,8 @@ Public Class UART
     Friend Shared ReadOnly OpenPorts As New Dictionary(Of IntPtr, Port)
     Private Shared lastHandle As Integer = 0
 
-    ''' <summary>Opens a connection such as "COM1,9600"; returns IntPtr.Zero when it names no port or baud rate.</summary>
+    ''' <summary>Opens a connection such as "COM1,9600"; returns IntPtr.Zero when it names no port or baud rate,
+    ''' or when the port is still open, as a serial port takes one handle at a time.</summary>
     Public Shared Function Open(ByVal connection As String) As IntPtr
         Dim parts As String() = connection.Split(","c)
         Dim opened As New Port
@@ -42,6 +44,10 @@ Public Class UART
         End If
         If parts.Length < 2 OrElse Not Integer.TryParse(parts(1), opened.BaudRate) Then
             ErrHandling.Fail(ErrCode.PAC_ERR_INVALID_BAUDRATE)
+            Return IntPtr.Zero
+        End If
+        If OpenPorts.Values.Any(Function(p) p.Number = opened.Number) Then
+            ErrHandling.Fail(ErrCode.PAC_ERR_PORT_IN_USE)
             Return IntPtr.Zero
         End If
         lastHandle += 1
