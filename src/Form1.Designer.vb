@@ -40,12 +40,12 @@ Partial Class Form1
         Me.label12 = New System.Windows.Forms.Label
         Me.label11 = New System.Windows.Forms.Label
         Me.txtDiLowValue = New System.Windows.Forms.TextBox
-        Me.btnOn = New System.Windows.Forms.Button
+        Me.btnRead = New System.Windows.Forms.Button
         Me.txtDiHighValue = New System.Windows.Forms.TextBox
         Me.label6 = New System.Windows.Forms.Label
         Me.txtReadDIValue = New System.Windows.Forms.TextBox
         Me.label5 = New System.Windows.Forms.Label
-        Me.btnOff = New System.Windows.Forms.Button
+        Me.btnClear = New System.Windows.Forms.Button
         Me.label10 = New System.Windows.Forms.Label
         Me.label9 = New System.Windows.Forms.Label
         Me.label4 = New System.Windows.Forms.Label
@@ -213,12 +213,12 @@ Partial Class Form1
         Me.panel2.Controls.Add(Me.label12)
         Me.panel2.Controls.Add(Me.label11)
         Me.panel2.Controls.Add(Me.txtDiLowValue)
-        Me.panel2.Controls.Add(Me.btnOn)
+        Me.panel2.Controls.Add(Me.btnRead)
         Me.panel2.Controls.Add(Me.txtDiHighValue)
         Me.panel2.Controls.Add(Me.label6)
         Me.panel2.Controls.Add(Me.txtReadDIValue)
         Me.panel2.Controls.Add(Me.label5)
-        Me.panel2.Controls.Add(Me.btnOff)
+        Me.panel2.Controls.Add(Me.btnClear)
         Me.panel2.Controls.Add(Me.label10)
         Me.panel2.Controls.Add(Me.label9)
         Me.panel2.Location = New System.Drawing.Point(13, 198)
@@ -257,14 +257,14 @@ Partial Class Form1
         Me.txtDiLowValue.Size = New System.Drawing.Size(80, 29)
         Me.txtDiLowValue.TabIndex = 32
         '
-        'btnOn
+        'btnRead
         '
-        Me.btnOn.Font = New System.Drawing.Font("Tahoma", 14.0!, System.Drawing.FontStyle.Regular)
-        Me.btnOn.Location = New System.Drawing.Point(8, 198)
-        Me.btnOn.Name = "btnOn"
-        Me.btnOn.Size = New System.Drawing.Size(298, 38)
-        Me.btnOn.TabIndex = 14
-        Me.btnOn.Text = "Read DIO and Latch Value (HEX)"
+        Me.btnRead.Font = New System.Drawing.Font("Tahoma", 14.0!, System.Drawing.FontStyle.Regular)
+        Me.btnRead.Location = New System.Drawing.Point(8, 198)
+        Me.btnRead.Name = "btnRead"
+        Me.btnRead.Size = New System.Drawing.Size(298, 38)
+        Me.btnRead.TabIndex = 14
+        Me.btnRead.Text = "Read DIO and Latch Value (HEX)"
         '
         'txtDiHighValue
         '
@@ -298,14 +298,14 @@ Partial Class Form1
         Me.label5.Size = New System.Drawing.Size(159, 29)
         Me.label5.Text = "DI Value(HEX)"
         '
-        'btnOff
+        'btnClear
         '
-        Me.btnOff.Font = New System.Drawing.Font("Tahoma", 14.0!, System.Drawing.FontStyle.Regular)
-        Me.btnOff.Location = New System.Drawing.Point(334, 198)
-        Me.btnOff.Name = "btnOff"
-        Me.btnOff.Size = New System.Drawing.Size(236, 38)
-        Me.btnOff.TabIndex = 21
-        Me.btnOff.Text = "Clear DIO latch Value"
+        Me.btnClear.Font = New System.Drawing.Font("Tahoma", 14.0!, System.Drawing.FontStyle.Regular)
+        Me.btnClear.Location = New System.Drawing.Point(334, 198)
+        Me.btnClear.Name = "btnClear"
+        Me.btnClear.Size = New System.Drawing.Size(236, 38)
+        Me.btnClear.TabIndex = 21
+        Me.btnClear.Text = "Clear DIO latch Value"
         '
         'label10
         '
@@ -451,12 +451,12 @@ Partial Class Form1
     Private WithEvents label12 As System.Windows.Forms.Label
     Private WithEvents label11 As System.Windows.Forms.Label
     Private WithEvents txtDiLowValue As System.Windows.Forms.TextBox
-    Private WithEvents btnOn As System.Windows.Forms.Button
+    Private WithEvents btnRead As System.Windows.Forms.Button
     Private WithEvents txtDiHighValue As System.Windows.Forms.TextBox
     Private WithEvents label6 As System.Windows.Forms.Label
     Private WithEvents txtReadDIValue As System.Windows.Forms.TextBox
     Private WithEvents label5 As System.Windows.Forms.Label
-    Private WithEvents btnOff As System.Windows.Forms.Button
+    Private WithEvents btnClear As System.Windows.Forms.Button
     Private WithEvents label10 As System.Windows.Forms.Label
     Private WithEvents label9 As System.Windows.Forms.Label
     Private WithEvents label4 As System.Windows.Forms.Label

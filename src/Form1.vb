@@ -16,7 +16,7 @@ Public Class Form1
     Dim intDiTotalCh As Int32
     Dim intDoTotalCh As Int32
 
-    Private Sub btnOn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOn.Click
+    Private Sub btnRead_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRead.Click
         'read DI/DO function
         intDiTotalCh = Convert.ToInt16(txtTotalDiChannel.Text)
         intDoTotalCh = Convert.ToInt16(txtTotalDoChannel.Text)
@@ -76,7 +76,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub btnOff_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOff.Click
+    Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
         'reset DIO latch value
         'open com port
         hPort = UART.Open("COM" & cmbComPort.Text & "," & txtBaudRate.Text)

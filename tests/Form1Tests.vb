@@ -65,10 +65,10 @@ Public Class Form1Tests
     <Fact>
     Public Sub ReadShowsDioAndBothLatches()
         Box("cmbComPort").Text = "1"
-        AssertANonNumberLetsThePortGo("btnOn", "txtAddress", "1")
+        AssertANonNumberLetsThePortGo("btnRead", "txtAddress", "1")
         WriteDo("A5")
         WriteDo("0F")
-        Click("btnOn")
+        Click("btnRead")
         Assert.Equal({"F", "F"}, {Box("txtReadDIValue").Text, Box("txtReadDoValue").Text})
         Assert.Equal({"F", "AF", "0", "A0"}, LatchBoxes())
     End Sub
@@ -76,12 +76,12 @@ Public Class Form1Tests
     <Fact>
     Public Sub ClearResetsBothLatches()
         Box("cmbComPort").Text = "2"
-        AssertANonNumberLetsThePortGo("btnOff", "txtAddress", "2")
+        AssertANonNumberLetsThePortGo("btnClear", "txtAddress", "2")
         WriteDo("A5")
         WriteDo("0F")
-        Click("btnOff")
+        Click("btnClear")
         Assert.Equal({"0", "0", "0", "0"}, LatchBoxes())
-        Click("btnOn")
+        Click("btnRead")
         Assert.Equal({"0", "0", "0", "0"}, LatchBoxes())
         Assert.Equal("F", Box("txtReadDoValue").Text)
     End Sub
@@ -103,9 +103,9 @@ Public Class Form1Tests
         Box("cmbComPort").Text = "4"
         Box("txtAddress").Text = "02"
         Dim timeout As String = "PAC_ERR_TIMEOUTError Code: 0x4"
-        Assert.Equal({timeout}, ClickAndCloseMessages("btnOff"))
+        Assert.Equal({timeout}, ClickAndCloseMessages("btnClear"))
         Assert.Equal({"0", "0", "0", "0"}, LatchBoxes())
-        Assert.Equal({timeout, timeout, timeout}, ClickAndCloseMessages("btnOn"))
+        Assert.Equal({timeout, timeout, timeout}, ClickAndCloseMessages("btnRead"))
         Assert.Equal({"0", "0"}, {Box("txtReadDIValue").Text, Box("txtReadDoValue").Text})
         Box("txtDOWriteValue").Text = "1"
         Assert.Equal({timeout}, ClickAndCloseMessages("btnWriteDo"))
